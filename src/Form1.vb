@@ -4,8 +4,8 @@ Public Class Form1
 
     End Sub
 
-    Private Sub VersionToolStripMenuItem_Click(sender As Object, e As EventArgs)
-
+    Private Sub VersionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VersionToolStripMenuItem.Click
+        Form3.ShowDialog()
     End Sub
 
     Private Sub TwitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TwitterToolStripMenuItem.Click

@@ -58,6 +58,12 @@ Public Class MainWindowTests
         Assert.Equal("Why are all the links adfly?", CaptionOfModal("help", "why are all the links adfly?", Sub(f) f.Close()))
     End Sub
 
+    <Fact>
+    Public Sub VersionShowsTheAboutDialogAndOkClosesIt()
+        Dim pressOk = Sub(f As Form) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Ok").PerformClick()
+        Assert.Equal("About", CaptionOfModal("About", "Version", pressOk))
+    End Sub
+
     ''' <summary>
     ''' Mono 6.8 never hands a URL to xdg-open, but first tries it as a program path relative to the
     ''' current directory: a recorder placed there shows which URL the item handed to the shell.
