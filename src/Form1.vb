@@ -17,7 +17,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem1.Click
+    Private Sub InfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InfoToolStripMenuItem.Click
         ' The version text is hard-coded here and again in the about dialog's label, so update
         ' both together.
         MsgBox("You are using v1.0", MsgBoxStyle.Information, "Info")
